@@ -32,14 +32,14 @@ Public Class GetData
                 xml = m_WeedsService.SelectAllRecords(rowCount).OuterXml
                 If xml.Length > 0 Then
                     recordDoc.LoadXml(xml)
-                    If Not (recordDoc Is Nothing) AndAlso Not (recordDoc.ChildNodes.Count <= 1) Then
+                    If Not (recordDoc Is Nothing) AndAlso Not (recordDoc.DocumentElement Is Nothing) Then
                         rowCount += 1
-                        'document can have a xml header (we hope)
-                        currentRowCount += recordDoc.ChildNodes(1).ChildNodes.Count
+                        'the records are in the document element, with or without an xml header
+                        currentRowCount += recordDoc.DocumentElement.ChildNodes.Count
                         newRecords.UpdateLocalDB(recordDoc)
                     End If
                 End If
-            Loop While Not (recordDoc Is Nothing) AndAlso Not (recordDoc.ChildNodes(1).ChildNodes.Count <= 0)
+            Loop While Not (recordDoc Is Nothing) AndAlso Not (recordDoc.DocumentElement.ChildNodes.Count <= 0)
             newRecords.EndTransaction(True)
         Catch ex As Threading.ThreadAbortException
             'This exception can be ingored (thrown when thread is aborted)

@@ -102,7 +102,7 @@ Public Class UpdateDB
         bSuccess = False        'Only return true if the update was completed
 
         If records IsNot Nothing Then
-            Dim records_ As XmlNode = records.ChildNodes(1)
+            Dim records_ As XmlNode = records.DocumentElement
 
             For Each nameRecord In records_.ChildNodes
                 Dim sqlStr As String

@@ -2,6 +2,10 @@ Namespace My
 
     Partial Friend Class MyApplication
 
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.WeedsWebServiceSample.Form1
+        End Sub
+
     End Class
 
 End Namespace

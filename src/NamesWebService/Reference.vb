@@ -1549,4 +1549,63 @@ Namespace NamesWebService
         End Function
     End Class
     
+    ''' <summary>
+    ''' Handlers of the ...Completed events. Each receives the matching ...CompletedEventArgs.
+    ''' </summary>
+    Public Delegate Sub GetNameByKeyCompletedEventHandler(ByVal sender As Object, ByVal e As GetNameByKeyCompletedEventArgs)
+    
+    Public Delegate Sub GetNameByFullNameCompletedEventHandler(ByVal sender As Object, ByVal e As GetNameByFullNameCompletedEventArgs)
+    
+    Public Delegate Sub RegisterUsageCompletedEventHandler(ByVal sender As Object, ByVal e As RegisterUsageCompletedEventArgs)
+    
+    Public Delegate Sub IsAliveCompletedEventHandler(ByVal sender As Object, ByVal e As IsAliveCompletedEventArgs)
+    
+    Public Delegate Sub LoginCompletedEventHandler(ByVal sender As Object, ByVal e As LoginCompletedEventArgs)
+    
+    Public Delegate Sub GetSearchableCategoriesCompletedEventHandler(ByVal sender As Object, ByVal e As GetSearchableCategoriesCompletedEventArgs)
+    
+    Public Delegate Sub GetSearchableFieldsCompletedEventHandler(ByVal sender As Object, ByVal e As GetSearchableFieldsCompletedEventArgs)
+    
+    Public Delegate Sub SelectRecordDataSetCompletedEventHandler(ByVal sender As Object, ByVal e As SelectRecordDataSetCompletedEventArgs)
+    
+    Public Delegate Sub SelectRecordKeysCompletedEventHandler(ByVal sender As Object, ByVal e As SelectRecordKeysCompletedEventArgs)
+    
+    Public Delegate Sub SelectRecordCountCompletedEventHandler(ByVal sender As Object, ByVal e As SelectRecordCountCompletedEventArgs)
+    
+    Public Delegate Sub SearchCategoryDataSetCompletedEventHandler(ByVal sender As Object, ByVal e As SearchCategoryDataSetCompletedEventArgs)
+    
+    Public Delegate Sub SearchCategoryCountCompletedEventHandler(ByVal sender As Object, ByVal e As SearchCategoryCountCompletedEventArgs)
+    
+    Public Delegate Sub SearchCategoryKeysCompletedEventHandler(ByVal sender As Object, ByVal e As SearchCategoryKeysCompletedEventArgs)
+    
+    Public Delegate Sub SelectParentOfRecordCompletedEventHandler(ByVal sender As Object, ByVal e As SelectParentOfRecordCompletedEventArgs)
+    
+    Public Delegate Sub SelectChildrenOfRecordCompletedEventHandler(ByVal sender As Object, ByVal e As SelectChildrenOfRecordCompletedEventArgs)
+    
+    Public Delegate Sub SelectChangedRecordsCompletedEventHandler(ByVal sender As Object, ByVal e As SelectChangedRecordsCompletedEventArgs)
+    
+    Public Delegate Sub SelectAllRecordsCompletedEventHandler(ByVal sender As Object, ByVal e As SelectAllRecordsCompletedEventArgs)
+    
+    Public Delegate Sub SelectAllRecordsCountCompletedEventHandler(ByVal sender As Object, ByVal e As SelectAllRecordsCountCompletedEventArgs)
+    
+    Public Delegate Sub SelectNewRecordsCompletedEventHandler(ByVal sender As Object, ByVal e As SelectNewRecordsCompletedEventArgs)
+    
+    Public Delegate Sub SelectDeprecatedRecordCompletedEventHandler(ByVal sender As Object, ByVal e As SelectDeprecatedRecordCompletedEventArgs)
+    
+    Public Delegate Sub SetScopeCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+    
+    Public Delegate Sub SelectDataSourcesCompletedEventHandler(ByVal sender As Object, ByVal e As SelectDataSourcesCompletedEventArgs)
+    
+    Public Delegate Sub SelectRanksCompletedEventHandler(ByVal sender As Object, ByVal e As SelectRanksCompletedEventArgs)
+    
+    Public Delegate Sub SelectBioStatusOriginsCompletedEventHandler(ByVal sender As Object, ByVal e As SelectBioStatusOriginsCompletedEventArgs)
+    
+    Public Delegate Sub SelectBioStatusOccurrencesCompletedEventHandler(ByVal sender As Object, ByVal e As SelectBioStatusOccurrencesCompletedEventArgs)
+    
+    Public Delegate Sub SelectBioStatusRegionsCompletedEventHandler(ByVal sender As Object, ByVal e As SelectBioStatusRegionsCompletedEventArgs)
+    
+    Public Delegate Sub SelectBioStatusSchemasCompletedEventHandler(ByVal sender As Object, ByVal e As SelectBioStatusSchemasCompletedEventArgs)
+    
+    Public Delegate Sub SelectSupportedSchemasCompletedEventHandler(ByVal sender As Object, ByVal e As SelectSupportedSchemasCompletedEventArgs)
+    
 End Namespace
