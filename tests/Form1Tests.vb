@@ -123,12 +123,14 @@ Public Class Form1Tests
     <Fact>
     Public Sub GetAllWeedDataFillsTheLocalDatabase()
         Query("delete from tblName")
-        ' Start is pressed in the Get Data dialog once it is open; it closes itself when done.
+        ' Start is pressed in the Get Data dialog once it is open; it closes itself when done. A
+        ' download still running after a minute is cancelled, so a broken one fails, not hangs.
         Dim timer As New Timer With {.Interval = 100}
+        Dim started As Date = Date.MaxValue
         AddHandler timer.Tick, Sub()
                                    For Each form As Form In Application.OpenForms
-                                       If TypeOf form Is BusyForm AndAlso form.Visible Then
-                                           timer.Stop()
+                                       If TypeOf form Is BusyForm AndAlso form.Visible AndAlso (started = Date.MaxValue OrElse Date.Now > started.AddMinutes(1)) Then
+                                           started = Date.Now
                                            Find(Of Button)(form, "CncButton").PerformClick()
                                            Exit For
                                        End If
