@@ -18,9 +18,8 @@ Module WebServices
     Private ReadOnly m_Sessions As New HashSet(Of String)
 
     Sub Main()
-        Dim folder As String = Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location)
-        m_Names.Load(Path.Combine(folder, "names.xml"))
-        m_Weeds.Load(Path.Combine(folder, "weeds.xml"))
+        m_Names.Load(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "names.xml"))
+        m_Weeds.Load(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "weeds.xml"))
         Dim settings As System.Configuration.ClientSettingsSection = System.Configuration.ConfigurationManager.GetSection("applicationSettings/WeedsWebServiceSample.My.MySettings")
         Dim namesUri As New Uri(settings.Settings.Get("WeedsWebServiceSample_NamesWebService_NamesPublicWebService").Value.ValueXml.InnerText)
         Dim weedsUri As New Uri(settings.Settings.Get("WeedsWebServiceSample_WeedsWebService_WeedsPublicWebService").Value.ValueXml.InnerText)
