@@ -63,6 +63,8 @@ Public Class UpdateDB
     End Sub
 
     Public Sub EndTransaction(ByVal commit As Boolean)
+        'Nothing to end when no transaction was begun (e.g. the service was not reached first)
+        If m_Transaction Is Nothing Then Return
         If commit Then
             m_Transaction.Commit()
         Else
