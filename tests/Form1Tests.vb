@@ -149,15 +149,4 @@ Public Class Form1Tests
         Assert.Equal("pasture, roadsides, scrub", Query("select AttributeValues from tblAttribute where AttributeNameFK = 'urn:lsid:example.org:names:1001' and AttributeName = 'Habitat'"))
     End Sub
 
-    <Fact>
-    Public Sub GetAllWeedDataWithTheServiceDownShowsTheErrorAndKeepsTheDatabase()
-        ' Run as the Get Data dialog runs it, but on this thread, against a port nothing serves.
-        Dim tables As String = Query("select count(*) from tblName") + " " + Query("select count(*) from tblAttribute")
-        Dim completed As Boolean = False
-        Dim work As New GetData With {.m_WeedsService = New WeedsWebService.WeedsPublicWebService With {.Url = "http://localhost:1/WeedsWebService/WeedsWebService.asmx"}, .Completed = Sub() completed = True}
-        Assert.Single(MessagesShownBy(AddressOf work.Run))
-        Assert.True(completed)
-        Assert.Equal(tables, Query("select count(*) from tblName") + " " + Query("select count(*) from tblAttribute"))
-    End Sub
-
 End Class

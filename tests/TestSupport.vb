@@ -91,4 +91,11 @@ Public Module TestSupport
         End Using
     End Function
 
+    ''' <summary>
+    ''' The row counts of tblName and tblAttribute, joined by a space.
+    ''' </summary>
+    Public Function RowCounts() As String
+        Return Query("select count(*) from tblName") + " " + Query("select count(*) from tblAttribute")
+    End Function
+
 End Module

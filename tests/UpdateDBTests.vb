@@ -47,12 +47,23 @@ Public Class UpdateDBTests
         writer.BeginTransaction()
         writer.ClearLocalDB()
         writer.EndTransaction(False)
-        Assert.Equal("2 3", Query("select count(*) from tblName") + " " + Query("select count(*) from tblAttribute"))
+        Assert.Equal("2 3", RowCounts())
 
         writer.BeginTransaction()
         writer.ClearLocalDB()
         writer.EndTransaction(True)
-        Assert.Equal("0 0", Query("select count(*) from tblName") + " " + Query("select count(*) from tblAttribute"))
+        Assert.Equal("0 0", RowCounts())
+    End Sub
+
+    <Fact>
+    Public Sub GetAllWeedDataWithTheServiceDownShowsTheErrorAndKeepsTheDatabase()
+        ' Run as the Get Data dialog runs it, but on this thread, against a port nothing serves.
+        Dim tables As String = RowCounts()
+        Dim completed As Boolean = False
+        Dim work As New GetData With {.m_WeedsService = New WeedsWebService.WeedsPublicWebService With {.Url = "http://localhost:1/WeedsWebService/WeedsWebService.asmx"}, .Completed = Sub() completed = True}
+        Assert.Single(MessagesShownBy(AddressOf work.Run))
+        Assert.True(completed)
+        Assert.Equal(tables, RowCounts())
     End Sub
 
 End Class
