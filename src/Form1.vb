@@ -127,7 +127,7 @@ Public Class Form1
     End Sub
 
     Private Function AddNodeToTree(ByVal node As System.Xml.XmlNode, ByVal parentnode As System.Windows.Forms.TreeNodeCollection) As System.Windows.Forms.TreeNodeCollection
-        Dim nodeName As Object = node.Name
+        Dim nodeName As String = node.Name
         If Not node.Attributes Is Nothing Then
             Dim nodeAttrib As Xml.XmlAttribute
             For Each nodeAttrib In node.Attributes
@@ -149,7 +149,7 @@ Public Class Form1
     ''' </summary>
     Private Function CreateTreeNodeFromXmlNode(ByVal node As System.Xml.XmlNode) As System.Windows.Forms.TreeNode
         Dim dataNode As New Windows.Forms.TreeNode
-        Dim text As Object = node.Name
+        Dim text As String = node.Name
         If Not node.Attributes Is Nothing Then
             Dim nodeAttrib As Xml.XmlAttribute
             For Each nodeAttrib In node.Attributes
@@ -161,11 +161,11 @@ Public Class Form1
         If node.Name = "Value" AndAlso node.HasChildNodes Then
             dataNode = New Windows.Forms.TreeNode(node.FirstChild.InnerText)
         ElseIf node.HasChildNodes AndAlso node.FirstChild.Value IsNot Nothing Then
-            dataNode = New Windows.Forms.TreeNode(CStr(text))
+            dataNode = New Windows.Forms.TreeNode(text)
             Dim valueNode As New Windows.Forms.TreeNode(node.FirstChild.Value)
             dataNode.Nodes.Add(valueNode)
         ElseIf node.NodeType <> Xml.XmlNodeType.CDATA Then
-            dataNode = New Windows.Forms.TreeNode(CStr(text))
+            dataNode = New Windows.Forms.TreeNode(text)
         End If
         Return dataNode
     End Function
