@@ -104,9 +104,7 @@ Public Class UpdateDB
         bSuccess = False        'Only return true if the update was completed
 
         If records IsNot Nothing Then
-            Dim records_ As XmlNode = records.DocumentElement
-
-            For Each nameRecord In records_.ChildNodes
+            For Each nameRecord In records.DocumentElement.ChildNodes
                 Dim sqlStr As String
                 'Insert into tblName
                 sqlStr = "insert into tblname(NameLSID, NameFull, NameVernaculars) values(?, ?, ?)"
